@@ -1,0 +1,53 @@
+Partial Class Complaints
+    Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
+
+    Friend WithEvents cbSpe12 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe11 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe10 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe9 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe8 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe7 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe6 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe5 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe4 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe3 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe2 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents cbSpe1 As Melralin.Solutions.swWindowControls.swCheckBox
+    Friend WithEvents pbEdit As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents pbRemove As Melralin.Solutions.swWindowControls.swButton
+    Friend WithEvents rbLocLeft As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rbLocRight As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents dtpOnset As Melralin.Solutions.swWindowControls.swDateTimePicker
+    Friend WithEvents rbSevSevere As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rbSevMild As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rbSevModerate As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb8 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb10 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb9 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb4 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb7 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb6 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb5 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb1 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb2 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb0 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents rb3 As Melralin.Solutions.swWindowControls.swRadioButton
+    Friend WithEvents SwLabel5 As Melralin.Solutions.swWindowControls.swLabel
+    Friend WithEvents fgComplaints As C1.Win.C1FlexGrid.C1FlexGrid
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents txtSpecificsComments As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtPallativeComments As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtQualityComments As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtProvocativeComments As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtRadiatingComments As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtTimingComments As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents txtSideEffectsComments2 As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents XpSideEffects As UIComponents.XPPanel
+    Friend WithEvents txtOverallComments As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents ilpSpecifics As UIComponents.ItemLayoutPanel
+    Friend WithEvents btnDown As Melralin.Solutions.swWindowControls.swButtonGeneric
+    Friend WithEvents btnUp As Melralin.Solutions.swWindowControls.swButtonGeneric
+    Friend WithEvents XpOnset As UIComponents.XPPanel
+    Friend WithEvents txtOnsetComments As Melralin.Solutions.swWindowControls.swTextBox
+    Friend WithEvents ilpOnset As UIComponents.ItemLayoutPanel
+End Class

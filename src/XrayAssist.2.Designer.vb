@@ -1,0 +1,4 @@
+Partial Class XrayAssist
+    Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
+
+End Class

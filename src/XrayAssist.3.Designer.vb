@@ -1,0 +1,4 @@
+Partial Public Class XrayAssist
+    Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class XrayAssist
+    Inherits Melralin.Solutions.swfrmStandardSave.swfrmStandardSave
+
+End Class
