@@ -46,6 +46,11 @@ Partial Public Class Complaints
 
         InitializeComponent()
         Me.ShowInTaskbar = False
+        Dim sqlOptions As String = "select b.image_areas_id, d.option_type, d.description, b.option_type_id, b.option_id" _
+            & " from image_areas_options_types b, image_areas_options c, image_option_types d" _
+            & " where b.option_id = c.option_id and b.option_type_id = d.option_type_id order by b.sequence_no"
+        Dim daOptions As New SqlClient.SqlDataAdapter(sqlOptions, Melralin.Solutions.globals.swGlobals.gDBConnection1)
+        daOptions.Fill(dsSubjectiveOptions, "image_areas_options_types")
 
         'Add any initialization after the InitializeComponent() call
 

@@ -79,6 +79,11 @@ Partial Public Class Complaints
 #Region "Component Arrays"
 	Private SelectedComplaintId As ArrayList
 #End Region
+	''' <summary>
+	''' One row per option check box (image_areas_id, option_type, Description, option_type_id,
+	''' option_id), filled once by the constructor and filtered by LoadOptionTypes.
+	''' </summary>
+	Private dsSubjectiveOptions As New DataSet
 #End Region
 
 	Private components As System.ComponentModel.IContainer
