@@ -14,6 +14,9 @@ Public Module Host
         gDBConnection1.Open()
         gDBConnection2 = New SqlConnection(connectionString)
         gDBConnection2.Open()
+        ' The screens write and compare dates in the US form (e.g. "1/1/1800").
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("en-US")
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
         gPMPVersion = True
         gEraseScreenAllowed = True
         gExpandNotesText = True

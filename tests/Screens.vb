@@ -67,6 +67,15 @@ Public Module Screens
         Return texts
     End Function
 
+    ''' <summary>A mouse click at (x, y) of the control, in the order Windows Forms raises its events.</summary>
+    Public Sub ClickAt(ByVal target As Control, ByVal x As Integer, ByVal y As Integer)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)
+        Raise(target, "OnMouseDown", e)
+        Raise(target, "OnClick", e)
+        Raise(target, "OnMouseClick", e)
+        Raise(target, "OnMouseUp", e)
+    End Sub
+
     Public Function Query(ByVal sql As String, ByVal ParamArray values() As Object) As DataTable
         Connect()
         Dim command As New SqlCommand(sql, gDBConnection2)
@@ -81,6 +90,17 @@ Public Module Screens
     Public Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
         Dim table As DataTable = Query(sql, values)
         Return If(table.Rows.Count = 0, Nothing, table.Rows(0)(0))
+    End Function
+
+    ''' <summary>Stores a complaint of case 1 with the given options (image_option_types ids) and returns its id.</summary>
+    Public Function AddComplaint(ByVal patientId As Integer, ByVal visitId As Integer, ByVal areaId As Integer, ByVal sequenceNo As Integer, ByVal severity As String, ByVal ParamArray optionTypeIds() As Integer) As Integer
+        Dim complaintId As Integer = CInt(Scalar("select coalesce(max(complaint_id), 0) + 1 from patient_complaints"))
+        Query("insert into patient_complaints (complaint_id, patient_id, case_id, visit_id, image_areas_id, sequence_no, severity, overall_comments) values (@p0, @p1, 1, @p2, @p3, @p4, @p5, @p6)",
+              complaintId, patientId, visitId, areaId, sequenceNo, severity, severity & " " & areaId)
+        For Each optionTypeId As Integer In optionTypeIds
+            Query("insert into patient_complaints_detail (complaint_id, option_id, option_type_id) values (@p0, @p1, @p2)", complaintId, areaId * 10 + optionTypeId \ 10, optionTypeId)
+        Next
+        Return complaintId
     End Function
 
     Public Sub AddVisit(ByVal visitId As Integer, ByVal patientId As Integer, ByVal caseId As Integer, ByVal visitDate As Date)
