@@ -8,7 +8,6 @@ Namespace Melralin.Solutions.swfrmStandardSave
         Inherits Global.Melralin.Solutions.swfrmStandard.swfrmStandard
 
         Protected WithEvents swButtonSave As Global.Melralin.Solutions.swWindowControls.swButtonSave
-        Private _types As Dictionary(Of String, Type)
 
         Public Sub New()
             swButtonSave = New Global.Melralin.Solutions.swWindowControls.swButtonSave With {.Name = "swButtonSave", .Text = "&Save", .Location = New Point(8, 88), .Size = New Size(64, 72)}
@@ -54,7 +53,7 @@ Namespace Melralin.Solutions.swfrmStandardSave
             Next
             Dim params As New List(Of Object), columns As New List(Of String), marks As New List(Of String)
             For Each column As String In values.Keys
-                params.Add(Typed(column, values(column)))
+                params.Add(values(column))
                 columns.Add(column)
                 marks.Add("@p" & (params.Count - 1))
             Next
@@ -111,23 +110,10 @@ Namespace Melralin.Solutions.swfrmStandardSave
             For Each c As Control In dataControls
                 If CObj(c).ZIsKey Then
                     conditions.Add(ColumnOf(c) & " = @p" & params.Count)
-                    params.Add(Typed(ColumnOf(c), c.Text))
+                    params.Add(c.Text)
                 End If
             Next
             Return NewCommand(sql & " where " & String.Join(" and ", conditions), params.ToArray())
-        End Function
-
-        ' The value converted to the column's type (read once from the table), DBNull as it is.
-        Private Function Typed(ByVal column As String, ByVal value As Object) As Object
-            If _types Is Nothing Then
-                _types = New Dictionary(Of String, Type)(StringComparer.OrdinalIgnoreCase)
-                Using dr As SqlDataReader = NewCommand("select * from " & ZTableName & " where 1 = 0").ExecuteReader()
-                    For i As Integer = 0 To dr.FieldCount - 1
-                        _types(dr.GetName(i)) = dr.GetFieldType(i)
-                    Next
-                End Using
-            End If
-            Return If(IsDBNull(value), value, Convert.ChangeType(value, _types(column)))
         End Function
 
         Private Function DataControlList() As List(Of Control)
