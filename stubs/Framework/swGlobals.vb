@@ -7,9 +7,9 @@ Namespace Melralin.Solutions.globals
         Public gDBConnection2 As SqlConnection
         Public gPMPVersion As Boolean
         Public gSortCustomComplaints As Boolean
-        Public gCheckedColor1 As Color = Color.LightSkyBlue
-        Public gCheckedColor2 As Color = Color.Khaki
-        Public gCheckedColor3 As Color = Color.LightCoral
+        Public gCheckedColor1 As Color
+        Public gCheckedColor2 As Color
+        Public gCheckedColor3 As Color
         Public gSystemReadOnly As Boolean
         Public gTimeOffset As Integer
         Public gLastCopyVisitId As Integer
