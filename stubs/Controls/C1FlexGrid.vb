@@ -186,27 +186,30 @@ Namespace C1.Win.C1FlexGrid
         End Property
     End Class
 
-    Public Class RowCollection
+    ' The rows or the columns of a grid: Count adds or drops items at the end, Fixed counts the leading header items.
+    Public MustInherit Class GridItems(Of T)
         Implements IEnumerable
 
-        Private ReadOnly _grid As C1FlexGrid
-        Private ReadOnly _rows As New List(Of Row)
-        Private _fixed As Integer = 1
-        Private _defaultSize As Integer = 20
+        Protected ReadOnly _grid As C1FlexGrid
+        Private ReadOnly _items As New List(Of T)
+        Private _fixed As Integer
 
-        Friend Sub New(grid As C1FlexGrid)
+        Friend Sub New(grid As C1FlexGrid, fixed As Integer)
             _grid = grid
+            _fixed = fixed
         End Sub
+
+        Protected MustOverride Function NewItem() As T
 
         Public Property Count As Integer
             Get
-                Return _rows.Count
+                Return _items.Count
             End Get
             Set(value As Integer)
-                Do While _rows.Count < value
-                    _rows.Add(New Row(_grid))
+                Do While _items.Count < value
+                    _items.Add(NewItem())
                 Loop
-                If _rows.Count > value Then _rows.RemoveRange(value, _rows.Count - value)
+                If _items.Count > value Then _items.RemoveRange(value, _items.Count - value)
                 _grid.Changed()
             End Set
         End Property
@@ -220,6 +223,41 @@ Namespace C1.Win.C1FlexGrid
                 _grid.Changed()
             End Set
         End Property
+
+        Default Public ReadOnly Property Item(index As Integer) As T
+            Get
+                Return _items(index)
+            End Get
+        End Property
+
+        Public Function Add() As T
+            Dim item As T = NewItem()
+            _items.Add(item)
+            _grid.Changed()
+            Return item
+        End Function
+
+        Friend Function IndexOf(item As T) As Integer
+            Return _items.IndexOf(item)
+        End Function
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return _items.GetEnumerator()
+        End Function
+    End Class
+
+    Public Class RowCollection
+        Inherits GridItems(Of Row)
+
+        Private _defaultSize As Integer = 20
+
+        Friend Sub New(grid As C1FlexGrid)
+            MyBase.New(grid, 1)
+        End Sub
+
+        Protected Overrides Function NewItem() As Row
+            Return New Row(_grid)
+        End Function
 
         Public Property DefaultSize As Integer
             Get
@@ -230,75 +268,17 @@ Namespace C1.Win.C1FlexGrid
                 _grid.Changed()
             End Set
         End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As Row
-            Get
-                Return _rows(index)
-            End Get
-        End Property
-
-        Public Function Add() As Row
-            Dim r As New Row(_grid)
-            _rows.Add(r)
-            _grid.Changed()
-            Return r
-        End Function
-
-        Friend Function IndexOf(r As Row) As Integer
-            Return _rows.IndexOf(r)
-        End Function
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _rows.GetEnumerator()
-        End Function
     End Class
 
     Public Class ColumnCollection
-        Implements IEnumerable
-
-        Private ReadOnly _grid As C1FlexGrid
-        Private ReadOnly _cols As New List(Of Column)
-        Private _fixed As Integer
+        Inherits GridItems(Of Column)
 
         Friend Sub New(grid As C1FlexGrid)
-            _grid = grid
+            MyBase.New(grid, 0)
         End Sub
 
-        Public Property Count As Integer
-            Get
-                Return _cols.Count
-            End Get
-            Set(value As Integer)
-                Do While _cols.Count < value
-                    _cols.Add(New Column(_grid))
-                Loop
-                If _cols.Count > value Then _cols.RemoveRange(value, _cols.Count - value)
-                _grid.Changed()
-            End Set
-        End Property
-
-        Public Property Fixed As Integer
-            Get
-                Return _fixed
-            End Get
-            Set(value As Integer)
-                _fixed = value
-                _grid.Changed()
-            End Set
-        End Property
-
-        Default Public ReadOnly Property Item(index As Integer) As Column
-            Get
-                Return _cols(index)
-            End Get
-        End Property
-
-        Friend Function IndexOf(c As Column) As Integer
-            Return _cols.IndexOf(c)
-        End Function
-
-        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
-            Return _cols.GetEnumerator()
+        Protected Overrides Function NewItem() As Column
+            Return New Column(_grid)
         End Function
     End Class
 
