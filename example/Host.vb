@@ -17,9 +17,14 @@ Public Module Host
         ' The screens write and compare dates in the US form (e.g. "1/1/1800").
         Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("en-US")
         Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
-        gPMPVersion = True
-        gEraseScreenAllowed = True
-        gExpandNotesText = True
+        ' The practice program's settings, one appSettings key each, named after the global.
+        Dim settings As KeyValueConfigurationCollection = config.AppSettings.Settings
+        gSystemReadOnly = CBool(settings("SystemReadOnly").Value)
+        gSortCustomComplaints = CBool(settings("SortCustomComplaints").Value)
+        gPMPVersion = CBool(settings("PMPVersion").Value)
+        gEraseScreenAllowed = CBool(settings("EraseScreenAllowed").Value)
+        gExpandNotesText = CBool(settings("ExpandNotesText").Value)
+        gTimeOffset = CInt(settings("TimeOffset").Value)
         gCheckedColor1 = Color.LightGreen
         gCheckedColor2 = Color.Gold
         gCheckedColor3 = Color.Salmon
