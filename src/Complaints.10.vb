@@ -52,9 +52,10 @@ Partial Public Class Complaints
             rdrComplaints.Close()
             'Now, if we have a complaint_id, we go get the data to display
             If lngComplaintId = 0 Then
-                ' The method does not return after this message. The option groups below are still
-                ' cleared, and the detail query then runs with complaint_id 0.
+                ' Nothing is copied, so the method returns and the user's entries are left as they
+                ' were.
                 MessageBox.Show("The visit selected does not contain this area of complaint.")
+                Exit Sub
             End If
             'At this point now, we have a complaint_id
             'Just need to set the buttons back to True False state

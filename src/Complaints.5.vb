@@ -15,6 +15,7 @@ Partial Public Class Complaints
 
         dtpOnset.bInitializing = False
         dtpOnset.bStayFalse = False
+        Return True
 
     End Function
 

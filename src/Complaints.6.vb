@@ -95,8 +95,8 @@ Partial Public Class Complaints
 
     Private Sub ImageMap1_RegionClick(ByVal index As Integer, ByVal key As String) Handles ImageMap1.RegionClick
         ' The cap is checked before any state is touched, so a refused click leaves the screen
-        ' exactly as it was.
-        If _VisibleColumns >= MAX_COMPLAINTS Then
+        ' exactly as it was. A region that already holds a complaint still opens for editing.
+        If _VisibleColumns >= MAX_COMPLAINTS AndAlso Not ShouldBeEditNotAdd(CInt(Me.ImageAreaId(index))) Then
             MessageBox.Show("You may only only have " & MAX_COMPLAINTS.ToString & " complaints for a patient at this time.")
             Exit Sub
         End If

@@ -154,6 +154,7 @@ Partial Public Class Complaints
                 NonpolyCoord = SelectedCoordinatePoints(cnt).ToString.Split(delim)
             End If
 
+            myPath.Dispose()
             myPath = New GraphicsPath
 
             If SelectedCoordinateShapes(cnt).ToString = "Poly" Then
@@ -167,10 +168,13 @@ Partial Public Class Complaints
                 ' example, "50,40,10" gives x 40, y 30, width 20, height 20.
                 myPath.AddEllipse(CInt(NonpolyCoord(0)) - CInt(NonpolyCoord(2)), CInt(NonpolyCoord(1)) - CInt(NonpolyCoord(2)), CInt(NonpolyCoord(2)) * 2, CInt(NonpolyCoord(2)) * 2)
             End If
+            myBrush.Dispose()
             myBrush = New SolidBrush(SelectedCoordinateColor(cnt))
             e.Graphics.FillPath(myBrush, myPath)
             cnt += 1
         Loop
+        myPath.Dispose()
+        myBrush.Dispose()
 
     End Sub
 
@@ -388,8 +392,9 @@ Partial Public Class Complaints
     End Sub
 
     Private Sub fgOtherComplaints_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fgOtherComplaints.Click
-        ' The limit is checked before any area lookup, so nothing changes once the cap is reached.
-        If _VisibleColumns >= MAX_COMPLAINTS Then
+        ' The limit is checked before any state changes, so nothing changes once the cap is reached,
+        ' except that an entry that already holds a complaint still opens for editing.
+        If _VisibleColumns >= MAX_COMPLAINTS AndAlso Not ShouldBeEditNotAdd(fgOtherComplaints.Item(fgOtherComplaints.Row, 0)) Then
             MessageBox.Show("You may only only have " & MAX_COMPLAINTS.ToString & " complaints for a patient at this time.")
             Exit Sub
         End If

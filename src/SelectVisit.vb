@@ -30,6 +30,7 @@ Public Class SelectVisit
     Public Overrides Function LoadComplete(ByVal bnew As Boolean) As Boolean
 
         PopulateVisit()
+        Return True
 
     End Function
 
@@ -53,15 +54,17 @@ Public Class SelectVisit
         sSql = sSql & " order by 2 desc, 1 desc"
         dr = ExecuteReader(gDBConnection1, CommandType.Text, sSql)
 
-        Do While dr.Read
-            lvi = New ListViewItem(CStr(dr("visit_id")))
-            lvi.SubItems.Add(CDate(dr("visit_date")).ToShortDateString)
-            lvi.SubItems.Add(CStr(dr("Description")))
+        Try
+            Do While dr.Read
+                lvi = New ListViewItem(CStr(dr("visit_id")))
+                lvi.SubItems.Add(CDate(dr("visit_date")).ToShortDateString)
+                lvi.SubItems.Add(CStr(dr("Description")))
 
-            lvVisits.AddRow(lvi)
-        Loop
-
-        dr.Close()
+                lvVisits.AddRow(lvi)
+            Loop
+        Finally
+            dr.Close()
+        End Try
 
     End Sub
 

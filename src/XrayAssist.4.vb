@@ -7,6 +7,7 @@ Partial Public Class XrayAssist
 
     Public Overrides Function LoadComplete(ByVal bnew As Boolean) As Boolean
         PassOverTabPages()
+        Return True
     End Function
 
     ''' <summary>

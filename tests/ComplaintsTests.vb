@@ -217,8 +217,10 @@ Public Class ComplaintsTests
                 Click(dialog, "pbSelect")
             End Sub)
 
+        Find(Of CheckBox)(screen, "cbPal1").Checked = True
         Dim messages As List(Of String) = Answering(Sub() Click(screen, "btnCopyDetails"), choose(10802), "OK")
         Assert.Equal({"The visit selected does not contain this area of complaint."}, messages)
+        Assert.True(Find(Of CheckBox)(screen, "cbPal1").Checked)
 
         Answering(Sub() Click(screen, "btnCopyDetails"), choose(10801))
         Assert.True(Find(Of RadioButton)(screen, "rbSevModerate").Checked)
