@@ -1,4 +1,0 @@
-Partial Public Class XrayAssist
-    Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
-
-End Class

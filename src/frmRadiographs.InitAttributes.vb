@@ -1,4 +1,0 @@
-Partial Public Class XrayAssist
-    Inherits Melralin.Solutions.swfrmStandardSave.swfrmStandardSave
-
-End Class
