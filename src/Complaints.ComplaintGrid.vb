@@ -4,7 +4,6 @@ Imports System.Data.SqlClient
 Imports Melralin.Solutions.swfrmStandard
 Imports System.Drawing.Drawing2D
 Imports C1.Win.C1FlexGrid
-Imports XPPanel.net
 
 Partial Public Class Complaints
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard

@@ -1,7 +1,5 @@
 Imports Melralin.Solutions.swWindowControls
-Imports dbhelper
 Imports C1.Win.C1FlexGrid
-Imports Melralin.Solutions.swglobals
 Imports System.Data.SqlClient
 
 

@@ -1,5 +1,4 @@
 Imports Melralin.Solutions.swfrmStandard
-Imports Melralin.Solutions.UIComponents.ImageMap
 Imports Melralin.Solutions.swWindowControls
 
 Partial Public Class Complaints

@@ -2,8 +2,6 @@ Imports System.Data.SqlClient
 Imports Melralin.Solutions.globals.swglobals
 Imports Melralin.Solutions.swdbhelper.dbHelper
 Imports Melralin.Solutions.swfrmStandard
-Imports swfrmStandardSave.swfrmStandardSave
-Imports swfrmBase.swfrmBase
 
 
 Partial Public Class Complaints

@@ -1,4 +1,3 @@
-Imports Melralin.Solutions.swGlobals
 Imports System.Drawing
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Imaging

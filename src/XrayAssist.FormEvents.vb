@@ -1,6 +1,3 @@
-Imports swSharedFunctionality
-Imports swCommonFunctionality1
-
 Partial Public Class XrayAssist
     Inherits melralin.solutions.swfrmStandardSave.swfrmStandardSave
 

@@ -1,6 +1,3 @@
-Imports Melralin.SWGlobals.SWGlobals
-Imports Melralin.SWGlobals
-Imports Melralin.Solutions.swfrmStandard.ImageMap
 Imports System.Windows.Forms
 Imports C1.Win.C1FlexGrid
 Imports System.Data.SqlClient
