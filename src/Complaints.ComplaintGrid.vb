@@ -138,7 +138,6 @@ Partial Public Class Complaints
         Dim cnt As Integer
         Dim delim As Char() = ","
         Dim tmpcoll As System.Collections.ArrayList = New System.Collections.ArrayList
-        Dim tmpcolr As Color
         Dim myPath As GraphicsPath = New GraphicsPath
         Dim myBrush As Brush = New SolidBrush(Color.CornflowerBlue)
         ' Points, shapes and colours are read at the same index, so the three lists must stay the

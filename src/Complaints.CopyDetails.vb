@@ -10,9 +10,6 @@ Imports UIComponents
 Partial Public Class Complaints
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
-#Region " Windows Form Designer generated code "
-
-#Region " Methods added to Complaints "
     Private Sub btnCopyDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCopyDetails.Click
         'Copy a prior complaint
         'Want to display a dataset of all complaints for the given case for all prior visits plus the current visit
@@ -20,8 +17,6 @@ Partial Public Class Complaints
         Dim lngComplaintId, i As Integer
         Dim MySelectedImageAreasId As String
 
-        Dim OverallComments As String
-        Dim OverallCommentsId As String
         Dim rdrComplaints, rdrComplaintDetail As SqlClient.SqlDataReader
         Dim MyCommand As String
 
@@ -217,9 +212,6 @@ Partial Public Class Complaints
                                     ByVal cb12 As swWindowControls.swCheckBox, ByVal cb13 As swWindowControls.swCheckBox, ByVal cb14 As swWindowControls.swCheckBox, _
                                     ByVal cb15 As swWindowControls.swCheckBox, ByVal cb16 As swWindowControls.swCheckBox, ByVal cb17 As swWindowControls.swCheckBox, _
                                     ByVal cb18 As swWindowControls.swCheckBox, ByVal cb19 As swWindowControls.swCheckBox, ByVal cb20 As swWindowControls.swCheckBox)
-        Dim rowCheck As Boolean = False
-        Dim i As Integer
-        Dim drImageChildren As DataRow
 
         cb1.Checked = False
         cb2.Checked = False
@@ -312,6 +304,4 @@ Partial Public Class Complaints
             Me.ActiveControl = SwLabel5  'Was xpSpecifics, but doesn't give select focus then
         End If
     End Sub
-#End Region
-#End Region
 End Class

@@ -6,11 +6,6 @@ Imports melralin.solutions.globals
 Partial Public Class Complaints
     Inherits swFrmStandard
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-
     'this method is called from Visit Screen (SelectComplaint)
     'it will fill the controls with appropriate values
     Private Sub LoadEditScreen(ByVal onset As Date, ByVal location As String, ByVal severity As String, ByVal painlevel As String, _

@@ -4,9 +4,6 @@ Imports Melralin.Solutions.swWindowControls
 Partial Public Class Complaints
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
-#Region "Component Designer Initialized Code - PART 6"
-
-
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart6()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Complaints))
         ' 
@@ -232,7 +229,5 @@ Partial Public Class Complaints
         Me.ResumeLayout(False)
         Me.PerformLayout()
     End Sub
-
-#End Region
 
 End Class

@@ -10,9 +10,6 @@ Imports UIComponents
 Partial Public Class Complaints
     Inherits Melralin.Solutions.swfrmStandard.swfrmStandard
 
-    'Attributes
-
-
     Private Sub LoadOptionTypes(ByVal xpPanel As XPPanel, ByVal OptionType As String, ByVal CommentsBox As Control, ByVal cb1 As swCheckBox, ByVal cb2 As swCheckBox _
                                 , ByVal cb3 As swCheckBox, ByVal cb4 As swCheckBox, ByVal cb5 As swCheckBox, ByVal cb6 As swCheckBox, ByVal cb7 As swCheckBox _
                                 , ByVal cb8 As swCheckBox, ByVal cb9 As swCheckBox, ByVal cb10 As swCheckBox, ByVal cb11 As swCheckBox, ByVal cb12 As swCheckBox _
