@@ -124,7 +124,7 @@ Partial Public Class Complaints
         End If
         ' Origin 2 with an existing complaint opens in edit mode, and Populate is called with mode
         ' 2.
-        If _Origin = 2 And _ComplaintId > 0 Then
+        If _Origin = UIComponents.clsVariables.enumComplaintsCallOrigin.po_Encounters And _ComplaintId > 0 Then
             LoadAreaOptions()
             bNew = False
             dtpOnset.Checked = False
@@ -434,7 +434,7 @@ Partial Public Class Complaints
 
             ' The message goes to the panel group's own window handle before xpOnset is brought
             ' into view.
-            SendMessage(ThisHandle.ToInt32, &H115, 6, 0)
+            SendMessage(ThisHandle.ToInt32, WM_VSCROLL, 6, 0)
             XpPanelGroup1.ScrollControlIntoView(XpOnset)
             ' The body side is cleared again after scrolling.
             cmbBodySide.SelectedIndex = -1

@@ -151,9 +151,9 @@ Partial Public Class Complaints
         XpPanelGroup1.ScrollControlIntoView(XpOnset)
 
         'When adding from Chief comment, default the new condition to true
-        If _Origin = 2 Then
+        If _Origin = UIComponents.clsVariables.enumComplaintsCallOrigin.po_Encounters Then
             ' This is set after ClearScreen so the default survives the clear. Only an _Origin of
-            ' 2 triggers it.
+            ' po_Encounters triggers it.
             cbNewCondition.Checked = True
         End If
     End Sub

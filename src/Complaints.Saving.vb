@@ -131,7 +131,7 @@ Partial Public Class Complaints
         LoadAreaOptions() 'load checkboxes and labels for this image area's options
         bNew = False
         Populate(2)
-        SendMessage(XpPanelGroup1.Handle.ToInt32(), &H115, 6, 0) 'Bring control to beginning of scrollable area
+        SendMessage(XpPanelGroup1.Handle.ToInt32(), WM_VSCROLL, 6, 0) 'Bring control to beginning of scrollable area
         XpPanelGroup1.ScrollControlIntoView(XpOnset)
 
     End Sub
