@@ -14,8 +14,7 @@ Partial Public Class Complaints
         'Copy a prior complaint
         'Want to display a dataset of all complaints for the given case for all prior visits plus the current visit
         'When selecting a complaint from the dataset, want to populate the screen with all the data on that complaint
-        Dim lngComplaintId, i As Integer
-        Dim MySelectedImageAreasId As String
+        Dim lngComplaintId As Integer
 
         Dim rdrComplaints, rdrComplaintDetail As SqlClient.SqlDataReader
         Dim MyCommand As String
@@ -112,17 +111,10 @@ Partial Public Class Complaints
 
                 'Need to set the area clicked to display the right one
                 lngComplaintId = CInt(rdrComplaints(1).ToString)
-                Dim MySequence As String = rdrComplaints(16).ToString
-                'Added 12-2-09
-                MySelectedImageAreasId = rdrComplaints(0).ToString
-                'End additions
                 'Additions 8-31-2015
-                Dim MyOnsetComments As String = sNullToEmpty(rdrComplaints(20))
-                Dim MyPainType As String = sNullToEmpty(rdrComplaints(21))
-                Dim MyFrequency As String = sNullToEmpty(rdrComplaints(22))
-                Dim MyNewCondition As String = sNullToEmpty(rdrComplaints(23))
-                Dim MyBodySide As String = sNullToEmpty(rdrComplaints(24))
-                Dim MyOnsetAtAccident As String = sNullToEmpty(rdrComplaints(MAX_COMPLAINTS))
+                Dim MyFrequency As String = sNullToEmpty(rdrComplaints(21))
+                Dim MyOnsetAtAccident As String = sNullToEmpty(rdrComplaints(24))
+                Dim MyOnsetAfterAccident As String = sNullToEmpty(rdrComplaints(25))
                 'End additions
                 MyCommand = "select c.description, d.option_type, d.description, b.sequence_no, a.option_type_id "
                 MyCommand = MyCommand & " from patient_complaints_detail a, image_areas_options_types b, image_areas_options c, image_option_types d "
@@ -172,7 +164,7 @@ Partial Public Class Complaints
                 lblAreaClicked.Text = rdrComplaints.GetString(7)
                 'Merge in new changes
                 'Additions 8-31-2015
-                LoadEditScreen(CDate(MyOnset.ToShortDateString), MyLocation, MySeverity, MyPainLevel, MyPainType, "", "XXX", MyBodySide, MyOnsetAtAccident, MyOverallComments, PallativeDetail, ProvocativeDetail, _
+                LoadEditScreen(CDate(MyOnset.ToShortDateString), MyLocation, MySeverity, MyPainLevel, MyFrequency, "", "XXX", MyOnsetAtAccident, MyOnsetAfterAccident, MyOverallComments, PallativeDetail, ProvocativeDetail, _
                                 QualityDetail, RadiatingDetail, SiteDetail, TimingDetail, SideEffectsDetail, SpecificsDetail)
                 'End of additions
                 'End of merge
@@ -194,7 +186,6 @@ Partial Public Class Complaints
                     'Have specifics comments so make the specifics panel show up
                     xpSpecifics.Visible = True
                 End If
-                i = i + 1
             End While
             rdrComplaints.Close()
         End If

@@ -75,7 +75,7 @@ Partial Class Complaints
         Me.cbSpe6.Location = New System.Drawing.Point(16, 56)
         Me.cbSpe6.Name = "cbSpe6"
         Me.cbSpe6.Size = New System.Drawing.Size(168, 24)
-        Me.cbSpe6.TabIndex = MAX_COMPLAINTS
+        Me.cbSpe6.TabIndex = 25
         Me.cbSpe6.Text = "SwCheckBox10"
         Me.cbSpe6.UseVisualStyleBackColor = False
         Me.cbSpe6.ZCheckedColor = 0

@@ -131,7 +131,7 @@ Partial Public Class Complaints
         'REASON: ADD LEGEND
         Dim rowL As C1.Win.C1FlexGrid.Row
         rowL = fgLegend.Rows.Add
-        rowL.Height = MAX_COMPLAINTS
+        rowL.Height = 25
 
         'UNKNOWN SEVERITY
         rngL = fgLegend.GetCellRange(rowL.Index, 0)
@@ -141,21 +141,21 @@ Partial Public Class Complaints
 
         'MILD SEVERITY
         rowL = fgLegend.Rows.Add
-        rowL.Height = MAX_COMPLAINTS
+        rowL.Height = 25
         rngL = fgLegend.GetCellRange(rowL.Index, 0)
         rngL.StyleNew.BackColor = gCheckedColor1
         fgLegend.Item(rowL.Index, 1) = "Mild"
 
         'MODERATE SEVERITY
         rowL = fgLegend.Rows.Add
-        rowL.Height = MAX_COMPLAINTS
+        rowL.Height = 25
         rngL = fgLegend.GetCellRange(rowL.Index, 0)
         rngL.StyleNew.BackColor = gCheckedColor2
         fgLegend.Item(rowL.Index, 1) = "Moderate"
 
         'SEVERE SEVERITY
         rowL = fgLegend.Rows.Add
-        rowL.Height = MAX_COMPLAINTS
+        rowL.Height = 25
         rngL = fgLegend.GetCellRange(rowL.Index, 0)
         rngL.StyleNew.BackColor = gCheckedColor3
         fgLegend.Item(rowL.Index, 1) = "Severe"
@@ -193,14 +193,14 @@ Partial Public Class Complaints
         Dim sqlString As String
         Dim dr As SqlDataReader
         Dim drInner As SqlDataReader
-        Dim patientComplaintDetailId As String
+        Dim ImageAreasId As String
         Dim ComplaintId As String
         Dim dtOnset As Date
         Dim sLocation As String
         Dim sSeverity As String
         Dim sPainlevel As String
         Dim sComments As String
-        Dim ImageAreaId As String
+        Dim SequenceNo As String
         Dim optionType As String
         Dim rowComplaints As C1.Win.C1FlexGrid.Row
         Dim cr As C1.Win.C1FlexGrid.CellRange
@@ -283,23 +283,20 @@ Partial Public Class Complaints
             sComments = sNullToEmpty(dr(6))
 
             ComplaintId = dr(1).ToString
-            ImageAreaId = dr(16).ToString
-            patientComplaintDetailId = dr(0).ToString
+            SequenceNo = dr(16).ToString
+            ImageAreasId = dr(0).ToString
 
             sPainType = sNullToEmpty(dr(20))
             sFrequency = sNullToEmpty(dr(21))
             sIsComplaintNew = sNullToEmpty(dr(22))
             sBodySide = sNullToEmpty(dr(23))
             sOnsetAtAccident = sNullToEmpty(dr(24))
-            ' onset_after_accident is index 25 of the select above, but this read uses
-            ' MAX_COMPLAINTS as the index. That constant and the column list have to stay in step,
-            ' and the constant also sets the legend row heights.
-            sOnsetAfterAccident = sNullToEmpty(dr(MAX_COMPLAINTS))
+            sOnsetAfterAccident = sNullToEmpty(dr(25))
 
             'GET COMPONET DETAIL FOR EACH COMPLAINT
             sqlString = "select c.description, d.option_type, d.description, b.sequence_no, a.option_type_id "
             sqlString = sqlString & " from patient_complaints_detail a, image_areas_options_types b, image_areas_options c, image_option_types d "
-            sqlString = sqlString & " where a.complaint_id = " & ComplaintId.ToString & " and a.option_id = b.option_id and a.option_type_id = b.option_type_id and b.option_id = c.option_id and b.option_type_id = d.option_type_id "
+            sqlString = sqlString & " where a.complaint_id = " & ComplaintId & " and a.option_id = b.option_id and a.option_type_id = b.option_type_id and b.option_id = c.option_id and b.option_type_id = d.option_type_id "
             ' Ordering is by option description then sequence_no, so each detail list comes out in
             ' that order.
             sqlString = sqlString & "order by 1,4"
@@ -358,13 +355,13 @@ Partial Public Class Complaints
                  PallativeDetail, ProvocativeDetail, QualityDetail, RadiatingDetail, SiteDetail, TimingDetail, SideEffectsDetail, SpecificsDetail)
 
                 'StoreComplaint IN USERDATA
-                fgComplaints.Cols(I).UserData = ComplaintId & "," & ImageAreaId & "," & patientComplaintDetailId
+                fgComplaints.Cols(I).UserData = ComplaintId & "," & SequenceNo & "," & ImageAreasId
 
                 'AUTOSIZE COLUMNS HEADED FOR A DATA DUMP ( ALREADY SIZED TO WIDEST CAPTION )
                 fgComplaints.AutoSizeCols(0, I, 0, I, 5, 0)
 
                 'MAKE A LISTING OF ALL THE SELECTED COMPLAINTS BOTH BY ID ONLY
-                If CInt(patientComplaintDetailId) > 0 And CInt(patientComplaintDetailId) <> 1000 And CInt(patientComplaintDetailId) <> 1001 And CInt(patientComplaintDetailId) <> 1002 Then
+                If CInt(ImageAreasId) > 0 And CInt(ImageAreasId) <> 1000 And CInt(ImageAreasId) <> 1001 And CInt(ImageAreasId) <> 1002 Then
                     SelectedComplaintId.Add(ComplaintId)
 
                     'KEEP LISTING OF COORDINATES AND SHAPE FOR EACH SELECTED COMPLAINT
@@ -389,8 +386,8 @@ Partial Public Class Complaints
                         rowComplaints.Selected = False
                         cr = fgOtherComplaints.GetCellRange(rowComplaints.Index, 1)
                         ' Column 0 holds the image_areas_id stored by InitializeImage, and
-                        ' patientComplaintDetailId holds the same column from this query.
-                        If fgOtherComplaints.Item(rowComplaints.Index, 0) = CInt(patientComplaintDetailId) Then
+                        ' ImageAreasId holds the same column from this query.
+                        If fgOtherComplaints.Item(rowComplaints.Index, 0) = CInt(ImageAreasId) Then
                             If sSeverity = "Mild" Or sPainlevel = "0" Or sPainlevel = "1" Or sPainlevel = "2" Or sPainlevel = "3" Then
                                 cr.StyleNew.BackColor = gCheckedColor1
                             ElseIf sSeverity = "Moderate" Or sSeverity = "Mild to Moderate" Or sPainlevel = "4" Or sPainlevel = "5" Or sPainlevel = "6" Or sPainlevel = "7" Then
