@@ -430,11 +430,9 @@ Partial Public Class Complaints
             End If
             bNew = True
 
-            Dim ThisHandle As IntPtr = XpPanelGroup1.Handle
-
             ' The message goes to the panel group's own window handle before xpOnset is brought
             ' into view.
-            SendMessage(ThisHandle.ToInt32, WM_VSCROLL, 6, 0)
+            SendMessage(XpPanelGroup1.Handle.ToInt32, WM_VSCROLL, 6, 0)
             XpPanelGroup1.ScrollControlIntoView(XpOnset)
             ' The body side is cleared again after scrolling.
             cmbBodySide.SelectedIndex = -1

@@ -164,7 +164,6 @@ Partial Public Class Complaints
     Private Function BuildPoints(ByVal Coordinates As String) As ArrayList
         Dim AreaPoints As New ArrayList
         Dim currentPoint As Integer
-        Dim currentPointingArray As Integer
 
         Dim separators As Char()
         Dim coords() As String
@@ -179,7 +178,6 @@ Partial Public Class Complaints
             dPoints = New Point(coords(currentPoint), coords(currentPoint + 1))
             AreaPoints.Add(dPoints)
             currentPoint = currentPoint + 2
-            currentPointingArray = currentPointingArray + 1
         Loop
         Return AreaPoints
     End Function

@@ -28,7 +28,7 @@ Partial Public Class Complaints
 
         Dim dr As DataRow = Nothing
         Dim i As Integer
-        Dim bWarnEmpty As Boolean = False
+        Dim bHasOptions As Boolean = False
 
         ' All 20 boxes are reset before filling. Otherwise a box filled for an earlier area or
         ' option type would stay visible, checked or tagged when the new list is shorter.
@@ -208,11 +208,11 @@ Partial Public Class Complaints
 
             ' This is set as soon as any row matches. It stays False only when the option type has
             ' no rows for this area.
-            bWarnEmpty = True
+            bHasOptions = True
 
         Next
 
-        If Not bWarnEmpty Then
+        If Not bHasOptions Then
             xpPanel.Visible = False
         Else
             ' The panel Tag takes option_id from the last row read by the loop, not from the first
@@ -222,7 +222,7 @@ Partial Public Class Complaints
         ' Buttons are treated as rows of five starting at cb1, cb6, cb11 and cb16, and the
         ' comments box goes 40 px below the start of the last row in use. With 7 options, cb6 is
         ' shown but cb11 is not, so the box lands at cb6.Y + 40.
-        If bWarnEmpty Then
+        If bHasOptions Then
             If Not cb6.Visible Then
                 CommentsBox.Location = New Point(CommentsBox.Location.X, cb1.Location.Y + 40)
             ElseIf Not cb11.Visible Then

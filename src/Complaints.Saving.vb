@@ -112,9 +112,9 @@ Partial Public Class Complaints
         Dim sUserData As String = fgComplaints.Cols(fgComplaints.Col).UserData
         Dim aUserData() As String = sUserData.Split(delims)
         Dim iComplaintID As String = aUserData(0)
-        Dim iCellId As String = aUserData(2)
+        Dim iImageAreaId As String = aUserData(2)
 
-        CurrentImageAreaId = iCellId
+        CurrentImageAreaId = iImageAreaId
         _ComplaintId = iComplaintID
         TabPage2.Enabled = True
         TabPage1.Enabled = False
@@ -194,7 +194,6 @@ Partial Public Class Complaints
             sNull = "'" & rbLocBilateral.Text & "'"
         ElseIf rbLocCenter.Checked Then
             sNull = "'" & rbLocCenter.Text & "'"
-        Else
         End If
         Return sNull
     End Function
@@ -213,7 +212,6 @@ Partial Public Class Complaints
             sNull = "'" & rbSevMildMod.Text & "'"
         ElseIf rbSevModerateSev.Checked Then
             sNull = "'" & rbSevModerateSev.Text & "'"
-        Else
         End If
         Return sNull
     End Function
@@ -230,7 +228,6 @@ Partial Public Class Complaints
             sNull = "'" & rbIntermittent.ZSaveValue & "'"
         ElseIf rbOccasional.Checked Then
             sNull = "'" & rbOccasional.ZSaveValue & "'"
-        Else
         End If
         Return sNull
     End Function
@@ -293,7 +290,6 @@ Partial Public Class Complaints
             sNull = "'9'"
         ElseIf rb10.Checked Then
             sNull = "'10'"
-        Else
         End If
         Return sNull
     End Function

@@ -37,8 +37,6 @@ Public Class SelectVisit
     Public Sub PopulateVisit()
 
         Dim lvi As ListViewItem
-        Dim iCount As Integer = 1
-        Dim lSelectedIndex As Integer = 0
         Dim dr As SqlDataReader
 
         ' This also runs from LoadComplete, so rows are cleared first to avoid listing each visit

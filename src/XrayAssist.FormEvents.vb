@@ -137,7 +137,6 @@ Partial Public Class XrayAssist
     ''' </summary>
     Private Sub ErrorCheckForm()
         Dim aryValidation As New System.Collections.ArrayList, errmsg As String
-        aryValidation.Clear()
         'Cervical
         If (SwRadioButton4.Checked = True Or SwRadioButton8.Checked = True) And cmbCervListIntensity.Text = "" Then
             aryValidation.Add("Cervical Listing ['Intensity']")
